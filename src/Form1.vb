@@ -26,7 +26,11 @@ Public Class Form1
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         'Initialize
         Dim Gross As Single
-        ' Text converts implicitly to Single; empty or non-numeric text throws here.
+        ' Text converts implicitly to Single, which throws on empty or non-numeric text, so report it instead.
+        If Not (IsNumeric(txtH.Text) And IsNumeric(txtR.Text) And IsNumeric(txtTax.Text)) Then
+            MessageBox.Show("Enter a number in each box.", Me.Text)
+            Exit Sub
+        End If
         Dim Hour As Single = txtH.Text
         Dim Rate As Single = txtR.Text
         Dim Net As Single

@@ -31,9 +31,19 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub CalculatePayWithAnEmptyBoxThrowsAndShowsNoResult()
+    Public Sub CalculatePayWithAnEmptyBoxReportsItAndShowsNoResult()
         Using form = ShowForm("", "12.5", "20")
-            Assert.Throws(Of InvalidCastException)(Sub() Press(form, "Button1"))
+            ' The report is a modal message box: note its title and close it from a timer.
+            Dim reported As String = Nothing
+            Using closer As New Timer With {.Interval = 200}
+                AddHandler closer.Tick, Sub()
+                                            Dim report = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f IsNot form)
+                                            If report IsNot Nothing Then reported = report.Text : report.Close()
+                                        End Sub
+                closer.Start()
+                Press(form, "Button1")
+            End Using
+            Assert.Equal(form.Text, reported)
             Assert.Equal({"", "", ""}, Results(form))
         End Using
     End Sub
