@@ -15,7 +15,7 @@ Public Class Form1
 
     End Sub
 
-#Region " Proteceted Code "
+#Region " Protected Code "
 
     Private Sub Button2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button2.Click
 
